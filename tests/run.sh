@@ -2,7 +2,9 @@
 # Builds every part and runs the tests under Mono and Xvfb; ends on the line "N passed, N failed".
 set -u
 cd "$(dirname "$0")/.."
-dotnet build tests/Tests.vbproj -nologo -v q || exit 1
+for project in tests/Tests.vbproj example/Example.vbproj; do
+  dotnet build "$project" -nologo -v q || exit 1
+done
 runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net452/xunit.console.exe)
 export MONO_IOMAP=all NUMBER_OF_PROCESSORS=$(nproc)
 xvfb-run -a mono "$runner" tests/bin/Debug/net48/Tests.dll -parallel none -noappdomain | tee /tmp/xunit-$$.log

@@ -1,0 +1,3 @@
+Public Class Employee
+    Inherits Person
+End Class
