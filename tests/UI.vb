@@ -9,6 +9,18 @@ Module UI
         Return form
     End Function
 
+    ''' <summary>
+    ''' Clicks a tool strip button with the mouse, through its strip, as a user would: Mono's
+    ''' PerformClick skips the strip's ItemClicked event.
+    ''' </summary>
+    Sub Click(item As ToolStripItem)
+        Dim center = New Drawing.Point(item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2)
+        Dim args As New MouseEventArgs(MouseButtons.Left, 1, center.X, center.Y, 0)
+        For Each name In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item.Owner, {args})
+        Next
+    End Sub
+
     ''' <summary>Runs the action; each message box it opens is read and closed.</summary>
     Function MessagesWhile(action As Action) As List(Of String)
         Dim messages As New List(Of String)
