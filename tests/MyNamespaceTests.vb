@@ -12,6 +12,7 @@ Public Class MyNamespaceTests
             Dim args = Environment.GetCommandLineArgs().Skip(1)
             Assert.Equal("  " & String.Join(",  ", args), info("Command  Line  Args"))
             Assert.Equal(Environment.GetEnvironmentVariable("NUMBER_OF_PROCESSORS"), info("Number  of  Procs"))
+            Assert.Equal(Reflection.Assembly.GetEntryAssembly().GetName().Version.ToString(), info("Version"))
             Assert.Equal(11, form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow AndAlso r.Cells(0).Value IsNot Nothing))
         End Using
     End Sub

@@ -29,8 +29,8 @@ Public Class Form1
             .AddMyInfoRow("Title", My.Application.Info.Title)
             .AddMyInfoRow("Version", My.Application.Info.Version.Major & "." & _
                                              My.Application.Info.Version.Minor & "." & _
-                                             My.Application.Info.Version.Revision & "." & _
-                                             My.Application.Info.Version.Build)
+                                             My.Application.Info.Version.Build & "." & _
+                                             My.Application.Info.Version.Revision)
         End With
     End Sub
 
